@@ -237,6 +237,7 @@ Public Class Form1
         If Button_Start.Text = "Stop" Then
             Timer1.Enabled = False
             Timer2.Enabled = False
+            Button_Check.Text = "Start"
             GroupBox_Init.Enabled = True
             GroupBox_CuDsw.Enabled = True
             GroupBox_CuOut.Enabled = False

@@ -72,10 +72,11 @@ Public Class Form1Tests
         Assert.Equal({False, False, True, True, True}, Groups())
         Assert.Equal("Stop", F.Button_Start.Text)
 
+        F.Button_Check.PerformClick()
         F.Button_Start.PerformClick()
         Assert.False(F.Timer1.Enabled Or F.Timer2.Enabled)
         Assert.Equal({True, True, False, False, False}, Groups())
-        Assert.Equal("Start", F.Button_Start.Text)
+        Assert.Equal({"Start", "Start"}, {F.Button_Start.Text, F.Button_Check.Text})
     End Sub
 
     <Fact>
