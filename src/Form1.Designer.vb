@@ -1205,7 +1205,7 @@ Partial Class Form1
         '
         Me.ComboBox_CheckInterval.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ComboBox_CheckInterval.FormattingEnabled = True
-        Me.ComboBox_CheckInterval.Items.AddRange(New Object() {"5", "10", "20", "30", "40", "50", "60", "70", "70", "90", "100", "500", "1000"})
+        Me.ComboBox_CheckInterval.Items.AddRange(New Object() {"5", "10", "20", "30", "40", "50", "60", "70", "80", "90", "100", "500", "1000"})
         Me.ComboBox_CheckInterval.Location = New System.Drawing.Point(53, 15)
         Me.ComboBox_CheckInterval.Name = "ComboBox_CheckInterval"
         Me.ComboBox_CheckInterval.Size = New System.Drawing.Size(56, 20)
@@ -1268,7 +1268,7 @@ Partial Class Form1
         '
         Me.ComboBox_ScanInterval.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ComboBox_ScanInterval.FormattingEnabled = True
-        Me.ComboBox_ScanInterval.Items.AddRange(New Object() {"5", "10", "20", "30", "40", "50", "60", "70", "70", "90", "100", "500", "1000"})
+        Me.ComboBox_ScanInterval.Items.AddRange(New Object() {"5", "10", "20", "30", "40", "50", "60", "70", "80", "90", "100", "500", "1000"})
         Me.ComboBox_ScanInterval.Location = New System.Drawing.Point(379, 33)
         Me.ComboBox_ScanInterval.Name = "ComboBox_ScanInterval"
         Me.ComboBox_ScanInterval.Size = New System.Drawing.Size(60, 24)
