@@ -171,15 +171,13 @@ Public Class Form1
 
     '出力ステイタスのラベル表示
     Private Function get_cu_out_status() As Integer
-        Dim status_word As String = ""
         Dim status_int_word As Integer
         Dim status As Integer
 
         Try
-            status_word = CStr(usbcunet.cunet_in(CInt(Label_cu_out_bank1.Text), 4))
-            ' Any failure in the read or parse lands in the catch, which returns 0 and leaves the
-            ' lamps and Tags as they were.
-            status_int_word = Integer.Parse(status_word)
+            status_int_word = usbcunet.cunet_in(CInt(Label_cu_out_bank1.Text), 4)
+            ' Any failure in the read lands in the catch, which returns 0 and leaves the lamps and
+            ' Tags as they were.
 
             '=== cunet out status 1 ===
             Label_cu_out_status1.Text = "&&H" + (status_int_word And (&HFF)).ToString("X02") 'For下位8bit
@@ -197,7 +195,7 @@ Public Class Form1
                 End If
             Next
 
-            status = CInt(status_word)
+            status = status_int_word
         Catch ex As Exception
             status = 0
         End Try
@@ -206,13 +204,11 @@ Public Class Form1
 
     '入力ステイタスのランプ表示
     Private Function get_cu_in_status() As Integer
-        Dim status_word As String = ""
         Dim status_int_word As Integer
         Dim status As Integer
 
         Try
-            status_word = CStr(usbcunet.cunet_in(CInt(Label_cu_in_bank1.Text), 4))
-            status_int_word = Integer.Parse(status_word)
+            status_int_word = usbcunet.cunet_in(CInt(Label_cu_in_bank1.Text), 4)
 
             Label_cu_in_status1.Text = "&&H" + (status_int_word And (&HFF)).ToString("X02")
             Label_cu_in_status2.Text = "&&H" + ((status_int_word And (&HFF00)) >> 8).ToString("X02")
@@ -224,7 +220,7 @@ Public Class Form1
                 End If
             Next
 
-            status = CInt(status_word)
+            status = status_int_word
         Catch ex As Exception
             status = 0
         End Try
