@@ -147,7 +147,7 @@ Public Class Form1
 
         ' Output bank is DSW1 as high hex digit and DSW2 as low digit. Example: DSW1="1", DSW2="A"
         ' gives 26, bank labels 2214 and 2215, and buttons 3712 to 3727.
-        cunet_bank = CInt((CLng("&H" & ComboBox_cuio_dsw1.Text) << 4) + CDbl("&H" & ComboBox_cuio_dsw2.Text))
+        cunet_bank = (CInt("&H" & ComboBox_cuio_dsw1.Text) << 4) + CInt("&H" & ComboBox_cuio_dsw2.Text)
         Label_cu_out_bank1.Text = CStr(cunet_bank * 8 + 2006)
         Label_cu_out_bank2.Text = CStr(cunet_bank * 8 + 2007)
         For i = 0 To 15
@@ -161,7 +161,7 @@ Public Class Form1
 
         ' Same packing with DSW3 and DSW4. Example: "0" and "2" give 2, bank labels 2016 and 2017,
         ' and channel labels 2128 to 2143.
-        cunet_bank = CInt((CLng("&H" & ComboBox_cuio_dsw3.Text) << 4) + CDbl("&H" & ComboBox_cuio_dsw4.Text))
+        cunet_bank = (CInt("&H" & ComboBox_cuio_dsw3.Text) << 4) + CInt("&H" & ComboBox_cuio_dsw4.Text)
         Label_cu_in_bank1.Text = CStr(cunet_bank * 8 + 2000)
         Label_cu_in_bank2.Text = CStr(cunet_bank * 8 + 2001)
         For i = 0 To 15
